@@ -4,9 +4,16 @@ Public Class frmMain
         ' converted; the other three are overwritten.
         If Not txtDez.Text = "" Then                        'wird geprüft wo die Eingabe ist
             If IsNumeric(txtDez.Text) = True Then           'und die eingegebenen Werte werden in die anderen Felder geschrieben
-                txtHex.Text = Hex(txtDez.Text)
-                txtOkt.Text = Oct(txtDez.Text)
-                txtASCII.Text = Chr(txtDez.Text)
+                ' Chr goes first, so that a code with no character (here one outside 0 to 255) is
+                ' marked before any field is written.
+                Try
+                    txtASCII.Text = Chr(txtDez.Text)
+                    txtHex.Text = Hex(txtDez.Text)
+                    txtOkt.Text = Oct(txtDez.Text)
+                Catch
+                    txtDez.Text = "keine Zahl"
+                    txtDez.BackColor = Color.Tomato
+                End Try
             Else
                 txtDez.Text = "keine Zahl"
                 txtDez.BackColor = Color.Tomato
@@ -14,14 +21,24 @@ Public Class frmMain
         ElseIf Not txtHex.Text = "" Then
             ' The "&H" prefix makes CInt read the text as a hex literal, e.g. "41" gives 65, octal
             ' 101 and "A".
-            txtDez.Text = CInt("&H" + txtHex.Text)
-            txtOkt.Text = Oct(CInt("&H" + txtHex.Text))
-            txtASCII.Text = Chr(CInt("&H" + txtHex.Text))
+            Try
+                txtASCII.Text = Chr(CInt("&H" + txtHex.Text))
+                txtDez.Text = CInt("&H" + txtHex.Text)
+                txtOkt.Text = Oct(CInt("&H" + txtHex.Text))
+            Catch
+                txtHex.Text = "keine Zahl"
+                txtHex.BackColor = Color.Tomato
+            End Try
         ElseIf Not txtOkt.Text = "" Then
             ' The "&O" prefix makes CInt read octal, e.g. "101" gives 65, hex 41 and "A".
-            txtDez.Text = CInt("&O" + txtOkt.Text)
-            txtHex.Text = Hex(CInt("&O" + txtOkt.Text))
-            txtASCII.Text = Chr(CInt("&O" + txtOkt.Text))
+            Try
+                txtASCII.Text = Chr(CInt("&O" + txtOkt.Text))
+                txtDez.Text = CInt("&O" + txtOkt.Text)
+                txtHex.Text = Hex(CInt("&O" + txtOkt.Text))
+            Catch
+                txtOkt.Text = "keine Zahl"
+                txtOkt.BackColor = Color.Tomato
+            End Try
         ElseIf Not txtASCII.Text = "" Then
             ' Asc reads only the first character, so "AB" gives 65.
             txtDez.Text = Asc(txtASCII.Text)
@@ -35,6 +52,9 @@ Public Class frmMain
         txtHex.Text = ""
         txtOkt.Text = ""
         txtASCII.Text = ""
+        txtDez.BackColor = SystemColors.Window
+        txtHex.BackColor = SystemColors.Window
+        txtOkt.BackColor = SystemColors.Window
     End Sub
 
     Private Sub cmdHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHelp.Click

@@ -47,6 +47,22 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Public Sub UmrechnenMarksAFieldItCannotConvert()
+        ' A Dezimal with no character, a Hexadezimal and an Oktal that are no number.
+        Dim names() As String = {"txtDez", "txtHex", "txtOkt"}
+        Dim inputs() As String = {"300", "ZZ", "89"}
+        For i As Integer = 0 To 2
+            Click("cmdReset")
+            Field(names(i)).Text = inputs(i)
+            Click("cmdUmrechnen")
+            Dim expected() As String = {"", "", "", ""}
+            expected(i) = "keine Zahl"
+            Assert.Equal(expected, Fields())
+            Assert.Equal(Drawing.Color.Tomato, Field(names(i)).BackColor)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ResetEmptiesAllFourFields()
         Field("txtDez").Text = "65"
         Click("cmdUmrechnen")
